@@ -11,7 +11,7 @@ Public Class MainUI
         Dim aryFi As IO.FileInfo() = di.GetFiles("*.wgi")
         Dim fi As IO.FileInfo
         For Each fi In aryFi
-            Me.IptBox.Items.Add(fi)
+            Me.IptBox.Items.Add(fi.Name)
         Next
         ' The string "true" converts to Boolean True. Selecting an item raises
         ' SelectedIndexChanged, which refills OptBox through RefreshOutput. The list is sorted, so
@@ -26,7 +26,7 @@ Public Class MainUI
         Dim aryFi As IO.FileInfo() = di.GetFiles("*.wgi")
         Dim fi As IO.FileInfo
         For Each fi In aryFi
-            Me.IptBox.Items.Add(fi)
+            Me.IptBox.Items.Add(fi.Name)
         Next
         If Me.IptBox.Items.Count > 0 Then Me.IptBox.SetSelected(0, "true")
 
@@ -43,7 +43,7 @@ Public Class MainUI
         Dim aryFi As IO.FileInfo() = di.GetFiles(fnamout)
         Dim fi As IO.FileInfo
         For Each fi In aryFi
-            Me.OptBox.Items.Add(fi)
+            Me.OptBox.Items.Add(fi.Name)
         Next
         If Me.OptBox.Items.Count > 0 Then Me.OptBox.SetSelected(0, "true")
     End Sub

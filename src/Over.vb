@@ -31,7 +31,7 @@ Public Class Over
         Dim fi As FileInfo
 
         For Each fi In fis                         'Display all the output files within the \Output directory
-            FromBox.Items.Add(fi)
+            FromBox.Items.Add(fi.Name)
         Next
 
     End Sub

@@ -35,4 +35,18 @@ Partial Public Class WIFE
     ''' and 3.5 becomes 4.
     ''' </summary>
     Dim matsyscode() As Double
+
+    ''' <summary>
+    ''' Sets up what the form needs before use: the layer arrays for the 40 layers it edits
+    ''' (indexed from 1), the layer count shown at start, and the MATSYS code of each entry of
+    ''' lmatsys in list order (1 for the first), the codes the solver reads.
+    ''' </summary>
+    Private Sub WIFE_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ReDim typeselarray(40), nrealxperarray(40), nlossyperarray(40), tlarray(40), matsysarray(40)
+        maxnum = Int(ttnumly.Text)
+        ReDim matsyscode(lmatsys.Items.Count - 1)
+        For i As Integer = 0 To matsyscode.GetUpperBound(0)
+            matsyscode(i) = i + 1
+        Next
+    End Sub
 End Class
