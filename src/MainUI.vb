@@ -147,7 +147,7 @@ Public Class MainUI
     ''' <summary>
     ''' Finds the first tab-separated header column whose name contains "GAMMA". It returns True as
     ''' soon as any data row holds 0 in that column. If no such column exists, it sets GAMcheck to
-    ''' False and returns False.
+    ''' False and returns False; a file with the column sets it back to True.
     ''' </summary>
     Function CheckGAMinDB() As Boolean
         Dim noGAM As Boolean = False
@@ -168,6 +168,7 @@ Public Class MainUI
             Parameters.GAMcheck = False
             Exit Function
         Else
+            Parameters.GAMcheck = True
             ' Starts at 1 to skip the header row. Double.Parse uses the current culture, and a
             ' cell that cannot be parsed throws.
             For i = 1 To dblines.GetUpperBound(0)

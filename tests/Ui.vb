@@ -65,7 +65,7 @@ Public Module Ui
             Dim awaited = pending.FirstOrDefault(Function(p) p.Key = f.Text)
             If awaited.Value IsNot Nothing AndAlso f.Visible Then
                 pending.Remove(awaited)
-                awaited.Value.Invoke(f)
+                f.BeginInvoke(awaited.Value, f)
             ElseIf f.GetType.Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)).Trim)
                 f.Close()
@@ -110,6 +110,11 @@ Public Module Ui
         For Each name In inputs
             File.Copy(Path.Combine(Repo, "tests", "data", name), Parameters.InputFolderPath & name)
         Next
+        Parameters.OverlapCheck = False
+        Parameters.StartOVLP = False
+        Parameters.OLfiles = False
+        Parameters.IPgenerated = False
+        Parameters.GAMcheck = True
         Messages.Clear()
         pending.Clear()
     End Sub
@@ -118,6 +123,8 @@ Public Module Ui
     Public Function Main() As MainUI
         Dim forms = Global.Waveguide_3.My.MyProject.Forms
         forms.MainUI = Nothing
+        forms.Over = Nothing
+        forms.Progress = Nothing
         forms.MainUI.Show()
         Return forms.MainUI
     End Function

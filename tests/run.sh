@@ -2,8 +2,8 @@
 # Builds the program, the solver stand-in and the tests, then runs the tests with mono under Xvfb.
 set -e
 here=$(cd "$(dirname "$0")/.." && pwd)
-dotnet build "$here/stubs/solver/Wguide13.vbproj" -c Release -v q -nologo
-dotnet build "$here/tests/Waveguide3.Tests.vbproj" -v q -nologo
+dotnet build "$here/stubs/solver/Wguide13.vbproj" -c Release -v q -nologo -clp:ErrorsOnly
+dotnet build "$here/tests/Waveguide3.Tests.vbproj" -v q -nologo -clp:ErrorsOnly
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 set +e
 MONO_IOMAP=all xvfb-run -a -s "-screen 0 1400x1000x24" mono "$runner" \

@@ -1,0 +1,6 @@
+X	ABS	PHASE	REAL	IMAG
+-1	0.3	0	0.3	0
+0	0.6	0	0.6	0
+1	0.9	0	0.9	0
+2	0.3	0	0.3	0
+End of file
