@@ -1,8 +1,8 @@
 Public NotInheritable Class SplashScreen1
 
     ''' <summary>
-    ''' Both placeholders in the version format string are {1}, so the Minor number fills them.
-    ''' Version 2.5 therefore shows "Version 5.05".
+    ''' The version format string takes the Major number in {0} and the Minor number in {1}, so
+    ''' version 2.5 shows "Version 2.05".
     ''' </summary>
     Private Sub SplashScreen1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Set up the dialog text at runtime according to the application's assembly information.  

@@ -77,6 +77,31 @@ Public Class PlotTests
     End Sub
 
     <Fact>
+    Public Sub SavesThePictureAsJpegBmpGifAndPng()
+        Ui.Install()
+        Outputs("two.nf")
+        Dim extensions = {"jpg", "bmp", "gif", "png"}
+        Ui.Run(Sub()
+                   Dim w = Ui.Main()
+                   w.PlotSELECTEDFileToolStripMenuItem.PerformClick()
+                   Dim cp = Global.Waveguide_3.My.MyProject.Forms.CreatePlot
+                   cp.BlockList.SetItemChecked(0, True)
+                   cp.YList.SetItemChecked(1, True)
+                   cp.PlotBtn.PerformClick()
+                   Dim p = Application.OpenForms.OfType(Of Plot).Last
+                   For k = 1 To 4
+                       Dim file = Parameters.OutputFolderPath & "picture." & extensions(k - 1)
+                       p.SaveFileDialog1.FilterIndex = k
+                       Ui.WhenOpen("Save an Image File", Sub(f) Ui.Choose(p.SaveFileDialog1, file))
+                       p.save.PerformClick()
+                   Next
+                   w.Close()
+               End Sub)
+        Dim formats = extensions.Select(Function(x) Drawing.Image.FromFile(Parameters.OutputFolderPath & "picture." & x).RawFormat)
+        Assert.Equal({Drawing.Imaging.ImageFormat.Jpeg, Drawing.Imaging.ImageFormat.Bmp, Drawing.Imaging.ImageFormat.Gif, Drawing.Imaging.ImageFormat.Png}, formats)
+    End Sub
+
+    <Fact>
     Public Sub BlocksRunFromTheirHeaderToTheNextHeader()
         Ui.Install()
         Outputs("two.nf")
