@@ -9,6 +9,7 @@ Public Module Ui
     Private ReadOnly work As New BlockingCollection(Of Action)
     Private ReadOnly thread As Thread = StartThread()
     Private ReadOnly pending As New List(Of KeyValuePair(Of String, Action(Of Form)))
+    Private ReadOnly seen As New List(Of Form)
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Repo As String = FindRepo()
     Public Root As String
@@ -59,11 +60,15 @@ Public Module Ui
         pending.Add(New KeyValuePair(Of String, Action(Of Form))(title, action))
     End Sub
 
-    ''' <summary>Closes each message box, keeping its text, and answers the awaited windows.</summary>
+    ''' <summary>
+    ''' Closes each message box, keeping its text, and answers the awaited windows; a window is
+    ''' handled once it has stayed open from one tick to the next, so its dialog loop runs.
+    ''' </summary>
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+        Dim open = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible).ToList
+        For Each f In open.Where(Function(o) seen.Contains(o))
             Dim awaited = pending.FirstOrDefault(Function(p) p.Key = f.Text)
-            If awaited.Value IsNot Nothing AndAlso f.Visible Then
+            If awaited.Value IsNot Nothing Then
                 pending.Remove(awaited)
                 f.BeginInvoke(awaited.Value, f)
             ElseIf f.GetType.Name = "MessageBoxForm" Then
@@ -71,6 +76,8 @@ Public Module Ui
                 f.Close()
             End If
         Next
+        seen.Clear()
+        seen.AddRange(open)
     End Sub
 
     ''' <summary>Leaves a field as the user does, raising its LostFocus.</summary>
@@ -82,7 +89,7 @@ Public Module Ui
     Public Sub Choose(ByVal dialog As FileDialog, ByVal file As String)
         Dim field = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)
         CType(field("fileNameComboBox"), ComboBox).Text = file
-        CType(field("openSaveButton"), Button).PerformClick()
+        GetType(FileDialog).GetMethod("OnClickOpenSaveButton", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dialog, {Nothing, EventArgs.Empty})
     End Sub
 
     ''' <summary>
