@@ -1,3 +1,4 @@
+' Part of the stand-in for the solver tools\wguide13.exe (see Solver.vb).
 ' Guided modes of a planar layer stack, the EVAL run over the loops, and the OVERLAP integral.
 Public Class Mode
     Public Neff, Alpha, Wzi As Double, Km, It As Integer

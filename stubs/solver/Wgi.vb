@@ -1,3 +1,4 @@
+' Part of the stand-in for the solver tools\wguide13.exe (see Solver.vb).
 ' The .wgi input: parameters, layers (first and last are the claddings) and the enabled loops.
 Public Class Layer
     Public Kind As String = "INDEX" ' INDEX, MATSYS or AIR
