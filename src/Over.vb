@@ -2,12 +2,13 @@ Imports System.IO
 
 Public Class Over
     ''' <summary>
-    ''' Evaluated once when the form is created, so it keeps the name filefname had at that moment;
+    ''' Set from filefname each time the dialog loads, so it names the input selected then;
     ''' "run1.wgi" gives "run1". This field, not Parameters.filename, is used below.
     ''' </summary>
-    Dim filename As String = Path.GetFileNameWithoutExtension(InputFolderPath & filefname)
+    Dim filename As String
 
     Private Sub Overlap_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        filename = Path.GetFileNameWithoutExtension(InputFolderPath & filefname)
         FromBox.Items.Clear()
         ToBox.Items.Clear()
 

@@ -25,6 +25,17 @@ Public Class OverlapTests
                    w.OVLP.PerformClick()
                    listed = w.OptBox.Items.Cast(Of Object).Select(Function(i) i.ToString).ToArray
                    Assert.StartsWith("OVERLAP of slab.wgi", w.LogBox.Items(0).ToString)
+                   ' A second overlap in the session is named after the input then selected.
+                   w.IptBox.SelectedItem = "wide.wgi"
+                   w.OptBox.SelectedItem = "wide.ovin"
+                   Ui.WhenOpen("Overlap", Sub(f)
+                                              Dim over = CType(f, Over)
+                                              over.FromBox.SelectedItem = "slab.ovin"
+                                              over.add.PerformClick()
+                                              over.Action.PerformClick()
+                                          End Sub)
+                   w.OVLP.PerformClick()
+                   Assert.Contains("wide.ovp", w.OptBox.Items.Cast(Of Object).Select(Function(i) i.ToString))
                    w.Close()
                End Sub)
         Assert.Contains("slab.ovp", listed)
