@@ -411,7 +411,7 @@ Public Class MainUI
     Private Sub DeleteSELECTEDInputFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteSELECTEDInputFileToolStripMenuItem.Click
         ' The file is deleted immediately with no confirmation, and the input list is rebuilt
         ' afterwards.
-        IO.File.Delete(Parameters.InputFolderPath & Me.IptBox.SelectedItem.ToString)
+        My.Computer.FileSystem.DeleteFile(Parameters.InputFolderPath & Me.IptBox.SelectedItem.ToString)
         RefreshInput()
     End Sub
 
@@ -427,7 +427,7 @@ Public Class MainUI
     Private Sub DeleteSelectedOutputFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteSelectedOutputFileToolStripMenuItem.Click
         ' The file is deleted without confirmation. RefreshOutput then relists outputs for the
         ' input that is still selected.
-        IO.File.Delete(Parameters.OutputFolderPath & Me.OptBox.SelectedItem.ToString)
+        My.Computer.FileSystem.DeleteFile(Parameters.OutputFolderPath & Me.OptBox.SelectedItem.ToString)
 
         RefreshOutput()
     End Sub

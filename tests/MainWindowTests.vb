@@ -32,18 +32,27 @@ Public Class MainWindowTests
         For Each f In {"b.db", "b.ly"}
             File.WriteAllText(Parameters.OutputFolderPath & f, "")
         Next
+        ' The program's own paths, resolved as the start script lays them out: a C: link in the
+        ' working directory, and C:\waveguide_3 being the install folder.
+        Dim inputs = Parameters.InputFolderPath, outputs = Parameters.OutputFolderPath, started = Environment.CurrentDirectory
+        Process.Start("ln", "-s " & Root & " " & Path.Combine(Root, "waveguide_3")).WaitForExit()
+        Process.Start("ln", "-s " & Root & " " & Path.Combine(Root, "C:")).WaitForExit()
+        Environment.CurrentDirectory = Root
+        Parameters.InputFolderPath = "C:\waveguide_3\work\Input\"
+        Parameters.OutputFolderPath = "C:\waveguide_3\work\Output\"
         Ui.Run(Sub()
                    Dim w = Ui.Main()
                    w.DeleteSELECTEDInputFileToolStripMenuItem.PerformClick()
                    Assert.Equal({"b.wgi"}, Names(w.IptBox))
-                   Assert.False(File.Exists(Parameters.InputFolderPath & "a.wgi"))
+                   Assert.False(File.Exists(inputs & "a.wgi"))
                    Dim gone = w.OptBox.SelectedItem.ToString
                    w.DeleteSelectedOutputFileToolStripMenuItem.PerformClick()
                    Assert.Equal(1, w.OptBox.Items.Count)
                    Assert.DoesNotContain(gone, Names(w.OptBox))
-                   Assert.False(File.Exists(Parameters.OutputFolderPath & gone))
+                   Assert.False(File.Exists(outputs & gone))
                    w.Close()
                End Sub)
+        Environment.CurrentDirectory = started
     End Sub
 
 End Class
