@@ -34,8 +34,9 @@ Public Class MainUI
 
     Private Sub RefreshOutput()
         Me.OptBox.Items.Clear()
-        ' An input file must be selected. The output list holds only files that share the selected
-        ' input's stem.
+        ' With no input file selected the list stays empty. Else it holds only files that share the
+        ' selected input's stem.
+        If Me.IptBox.SelectedItem Is Nothing Then Exit Sub
         Parameters.filefname = Me.IptBox.SelectedItem.ToString
         Parameters.filename = IO.Path.GetFileNameWithoutExtension(Parameters.InputFolderPath & Parameters.filefname)
         Dim fnamout As String = Parameters.filename & ".*"
@@ -60,6 +61,7 @@ Public Class MainUI
     End Sub
 
     Private Sub evaluate(ByVal command As String)
+        If Me.IptBox.SelectedItem Is Nothing Then MsgBox("Please refresh input file list and select an input file") : Exit Sub
         Me.Cursor = Cursors.WaitCursor
         Parameters.filefname = Me.IptBox.SelectedItem.ToString
         Parameters.filename = IO.Path.GetFileNameWithoutExtension(Parameters.InputFolderPath & Parameters.filefname)
@@ -109,6 +111,7 @@ Public Class MainUI
             Dim dblines As String() = IO.File.ReadAllLines(Parameters.OutputFolderPath & Parameters.filename & ".db")
             If dblines.Length <= 1 Then
                 MsgBox("No output data has been generated. Check input file.")
+                Exit Sub
             End If
             nodb = CheckGAMinDB()
             If nodb Then
@@ -236,6 +239,7 @@ Public Class MainUI
     End Sub
 
     Private Sub IptBox_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles IptBox.MouseDoubleClick
+        If Me.IptBox.SelectedItem Is Nothing Then MsgBox("Please refresh input file list and select an input file") : Exit Sub
         Process.Start(Parameters.InputFolderPath & Me.IptBox.SelectedItem.ToString)
     End Sub
     Private Sub IptBox_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles IptBox.MouseUp
@@ -284,6 +288,7 @@ Public Class MainUI
         End If
     End Sub
     Private Sub EditSELECTEDFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditSELECTEDFileToolStripMenuItem.Click
+        If Me.IptBox.SelectedItem Is Nothing Then MsgBox("Please refresh input file list and select an input file") : Exit Sub
         Process.Start(Parameters.InputFolderPath & Me.IptBox.SelectedItem.ToString)
     End Sub
     
@@ -306,15 +311,18 @@ Public Class MainUI
         WIFE.Show()
     End Sub
     Private Sub EditSelectedInputFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditSelectedInputFileToolStripMenuItem.Click
+        If Me.IptBox.SelectedItem Is Nothing Then MsgBox("Please refresh input file list and select an input file") : Exit Sub
         Process.Start(Parameters.InputFolderPath & Me.IptBox.SelectedItem.ToString)
     End Sub
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Application.Exit()
     End Sub
     Private Sub ViewSelectedInputFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewSelectedInputFileToolStripMenuItem.Click
+        If Me.IptBox.SelectedItem Is Nothing Then MsgBox("Please refresh input file list and select an input file") : Exit Sub
         Process.Start(Parameters.InputFolderPath & Me.IptBox.SelectedItem.ToString)
     End Sub
     Private Sub ViewSelectedOutputFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewSelectedOutputFileToolStripMenuItem.Click
+        If Me.OptBox.SelectedItem Is Nothing Then MsgBox("Please refresh output file list and select an output file") : Exit Sub
         Process.Start(Parameters.OutputFolderPath & Me.OptBox.SelectedItem.ToString)
     End Sub
     Private Sub EvaluateInputFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EvaluateInputFileToolStripMenuItem.Click
@@ -330,7 +338,7 @@ Public Class MainUI
 
     Private Sub CalculateOverlapIntegralToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculateOverlapIntegralToolStripMenuItem.Click
         ' Only a .ovin file is accepted as the reference file for the overlap run.
-        If Not IO.Path.GetExtension(Parameters.OutputFolderPath & Me.OptBox.SelectedItem.ToString).Equals(".ovin") Then
+        If Me.OptBox.SelectedItem Is Nothing OrElse Not IO.Path.GetExtension(Parameters.OutputFolderPath & Me.OptBox.SelectedItem.ToString).Equals(".ovin") Then
             MsgBox("Please select the .ovin file for overlap integral!")
         Else
             Parameters.ref_file = Me.OptBox.SelectedItem.ToString
@@ -369,13 +377,14 @@ Public Class MainUI
 
 
     Private Sub GetNum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetNum.Click
+        If Me.IptBox.SelectedItem Is Nothing Then MsgBox("Please refresh input file list and select an input file") : Exit Sub
         Parameters.filefname = Me.IptBox.SelectedItem.ToString
         Parameters.filename = IO.Path.GetFileNameWithoutExtension(Parameters.InputFolderPath & Parameters.filefname)
         GetEigens()
     End Sub
 
     Private Sub OVLP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OVLP.Click
-        If Not IO.Path.GetExtension(Parameters.OutputFolderPath & Me.OptBox.SelectedItem.ToString).Equals(".ovin") Then
+        If Me.OptBox.SelectedItem Is Nothing OrElse Not IO.Path.GetExtension(Parameters.OutputFolderPath & Me.OptBox.SelectedItem.ToString).Equals(".ovin") Then
             MsgBox("Please select the .ovin file for overlap integral!")
         Else
             Parameters.ref_file = Me.OptBox.SelectedItem.ToString
@@ -384,6 +393,7 @@ Public Class MainUI
     End Sub
 
     Private Sub GetEigenvaluesModeLabelsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BriefSummaryOfDBFileToolStripMenuItem.Click
+        If Me.IptBox.SelectedItem Is Nothing Then MsgBox("Please refresh input file list and select an input file") : Exit Sub
         Parameters.filefname = Me.IptBox.SelectedItem.ToString
         Parameters.filename = IO.Path.GetFileNameWithoutExtension(Parameters.InputFolderPath & Parameters.filefname)
         GetEigens()
@@ -409,6 +419,7 @@ Public Class MainUI
     End Sub
 
     Private Sub DeleteSELECTEDInputFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteSELECTEDInputFileToolStripMenuItem.Click
+        If Me.IptBox.SelectedItem Is Nothing Then MsgBox("Please refresh input file list and select an input file") : Exit Sub
         ' The file is deleted immediately with no confirmation, and the input list is rebuilt
         ' afterwards.
         My.Computer.FileSystem.DeleteFile(Parameters.InputFolderPath & Me.IptBox.SelectedItem.ToString)

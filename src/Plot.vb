@@ -210,7 +210,9 @@ Public Class Plot
         Next i
 
         ' Tell ZedGraph to refigure the axes since the data have changed     
-        masterPane.SetLayout(CreateGraphics, PaneLayout.SquareColPreferred)
+        Using g As Graphics = CreateGraphics()
+            masterPane.SetLayout(g, PaneLayout.SquareColPreferred)
+        End Using
 
         zgc.AxisChange()
         ' Taken after AxisChange so the saved image matches the final axis scales.
@@ -413,7 +415,7 @@ Public Class Plot
         SaveFileDialog1.Filter = "JPeg Image|*.jpg|Bitmap Image|*.bmp|Gif Image|*.gif|Png Image|*.png"
         SaveFileDialog1.Title = "Save an Image File"
         SaveFileDialog1.InitialDirectory = CurrentDir & "\work\output\"
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If Not SaveFileDialog1.FileName = "" Then
 

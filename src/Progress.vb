@@ -24,13 +24,13 @@ Public Class Progress
 
         End If
 
-        ' The timer drives both the looping bar and the polling for solver exit, so nothing closes
-        ' this form until a tick sees the process has ended.
+        ' The timer drives both the looping bar and the polling for solver exit, so once the solver
+        ' has started nothing closes this form until a tick sees the process has ended.
         Timer_Prog.Start()        'Starts the progress bar timer
 
         Try           'Very important. Displays error gracefully in case there is a crash.
 
-            modeig = Process.Start(Parameters.m98engine)
+            modeig = New Process
 
             modeig.StartInfo.FileName = Parameters.m98engine
             modeig.StartInfo.UseShellExecute = False
@@ -41,10 +41,16 @@ Public Class Progress
             modeig.StartInfo.WorkingDirectory = Path.GetDirectoryName(Parameters.m98engine)
 
             modeig.Start()  'Problem found where between closing the modecalc.exe, one may continue to perform operations
+            ' Both streams are read and dropped, so a solver that prints much never waits on a full pipe.
+            modeig.BeginOutputReadLine()
+            modeig.BeginErrorReadLine()
 
         Catch ex As Exception
 
+            ' No solver runs, so nothing is left to wait for.
+            Timer_Prog.Stop()
             MsgBox(ex.Message)     'This was done to find crashes. Helps find bugs easily.
+            Me.DialogResult = DialogResult.Abort
 
         End Try
 
@@ -55,7 +61,7 @@ Public Class Progress
 
         ' These shared settings are reset here, so the next Progress load shows the evaluation
         ' text again.
-        modeig.Kill()
+        If Not modeig.HasExited Then modeig.Kill()
         ILcheck = 30
         OverlapCheck = False
         Me.Close()

@@ -224,11 +224,11 @@ Partial Public Class WIFE
     End Sub
 
     Private Sub retrieve_lyinfo(ByVal type As Integer, ByVal mat As Integer, ByVal num As Integer)
-        If typeselarray(type) = 2 Then
+        If type = 2 Then
             UseMATS.Checked = True
             Call matsys_show()
             Call update_matsys13(mat, UseMATS.Checked)
-        ElseIf typeselarray(type) = 1 Then
+        ElseIf type = 1 Then
             UseID.Checked = True
             Call Index_show()
         End If
@@ -250,8 +250,8 @@ Partial Public Class WIFE
     Private Sub nextlayer_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nextlayer.Click
         lynum = Int(layerno.Text)
 
-        nrealxperarray(lynum) = Val(nreal.Text)
-        nlossyperarray(lynum) = Val(nloss.Text)
+        If UCase(Mid(Trim(nreal.Text), 1, 5)) = "XPERC" Then nrealxperarray(lynum) = nreal.Text Else nrealxperarray(lynum) = Val(nreal.Text)
+        If UCase(Mid(Trim(nloss.Text), 1, 5)) = "YPERC" Then nlossyperarray(lynum) = nloss.Text Else nlossyperarray(lynum) = Val(nloss.Text)
         matsysarray(lynum) = lmatsys.SelectedIndex
 
         update_typesel(lynum)
@@ -274,8 +274,8 @@ Partial Public Class WIFE
         update_typesel(lynum)
         ' Unlike the forward button, this also stores the thickness field before moving.
         tlarray(lynum) = Val(tl.Text)
-        nrealxperarray(lynum) = Val(nreal.Text)
-        nlossyperarray(lynum) = Val(nloss.Text)
+        If UCase(Mid(Trim(nreal.Text), 1, 5)) = "XPERC" Then nrealxperarray(lynum) = nreal.Text Else nrealxperarray(lynum) = Val(nreal.Text)
+        If UCase(Mid(Trim(nloss.Text), 1, 5)) = "YPERC" Then nlossyperarray(lynum) = nloss.Text Else nlossyperarray(lynum) = Val(nloss.Text)
         matsysarray(lynum) = lmatsys.SelectedIndex
 
         ' Layer 1 is the lower bound, so the number stays put there.
@@ -306,11 +306,12 @@ Partial Public Class WIFE
 
     Private Sub ttnumly_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ttnumly.LostFocus
         ' The form edits at most 40 layers. Larger counts are reset to 40.
-        If Int(ttnumly.Text) > 40 Then
+        If Int(Val(ttnumly.Text)) > 40 Then
             MsgBox("The total No. of layers cannot be greater than 40 in WIFE. Please use the text editor to add more layers!")
             ttnumly.Text = 40
+            maxnum = 40
         Else
-            maxnum = Int(ttnumly.Text)
+            maxnum = Int(Val(ttnumly.Text))
         End If
 
     End Sub

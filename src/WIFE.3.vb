@@ -108,11 +108,11 @@ Partial Public Class WIFE
     Private Sub SaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFile.Click
         ' Int floors the converted text, so "2.7" gives layer 2.
         lynum = Int(layerno.Text)
-        ' Commits the layer currently on screen into the arrays before the file is written. Val
-        ' reads only the leading number with a period as the decimal point, so "3.5x" gives 3.5
-        ' and text with no leading number gives 0.
-        nrealxperarray(lynum) = Val(nreal.Text)
-        nlossyperarray(lynum) = Val(nloss.Text)
+        ' Commits the layer currently on screen into the arrays before the file is written. An
+        ' XPERC or YPERC reference is kept as typed. Else Val reads only the leading number with a
+        ' period as the decimal point, so "3.5x" gives 3.5 and text with no leading number gives 0.
+        If UCase(Mid(Trim(nreal.Text), 1, 5)) = "XPERC" Then nrealxperarray(lynum) = nreal.Text Else nrealxperarray(lynum) = Val(nreal.Text)
+        If UCase(Mid(Trim(nloss.Text), 1, 5)) = "YPERC" Then nlossyperarray(lynum) = nloss.Text Else nlossyperarray(lynum) = Val(nloss.Text)
         matsysarray(lynum) = lmatsys.SelectedIndex
         ' finish up dialog box stuff
         SaveFileDialog1.Title = "Save as"
@@ -121,7 +121,8 @@ Partial Public Class WIFE
         SaveFileDialog1.Filter = " WGI files(*.wgi)|*.wgi"
         ' The dialog opens in the work\input folder under Parameters.CurrentDir.
         SaveFileDialog1.InitialDirectory = Parameters.CurrentDir & "\work\input\"
-        SaveFileDialog1.ShowDialog()
+        ' A cancelled dialog writes nothing and leaves the form open.
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         InFileWriteOut(SaveFileDialog1.FileName)
         Me.Close()
     End Sub

@@ -20,12 +20,13 @@ Partial Public Class WIFE
     ''' These arrays are declared without bounds, so each is Nothing until it is dimensioned;
     ''' indexing one before that throws a NullReferenceException. ReDim without Preserve replaces an
     ''' array and clears every value already stored, so resizing one that holds layer data needs
-    ''' Preserve to keep it. After sizing, Integer and Double elements start at 0, so a layer that
-    ''' was never filled reads as 0 rather than as blank.
+    ''' Preserve to keep it. After sizing, Integer and Double elements start at 0, and the form's
+    ''' load sets the text ones to "0", so a layer that was never filled reads as 0 rather than as
+    ''' blank.
     ''' </summary>
     Dim typeselarray() As Integer 'Stores array of all layer material ID's
-    Dim nrealxperarray() As Double 'Stores array of all layer real parts
-    Dim nlossyperarray() As Double 'Stores array of all layer loss (or imaginary) parts
+    Dim nrealxperarray() As String 'Stores array of all layer real parts, or XPERC references
+    Dim nlossyperarray() As String 'Stores array of all layer loss (or imaginary) parts, or YPERC references
     Dim tlarray() As Double 'Stores array of all layer thicknesses
     Dim matsysarray() As Integer 'Stores array of all layer material system choices
     ''' <summary>
@@ -43,6 +44,9 @@ Partial Public Class WIFE
     ''' </summary>
     Private Sub WIFE_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ReDim typeselarray(40), nrealxperarray(40), nlossyperarray(40), tlarray(40), matsysarray(40)
+        For i As Integer = 0 To 40
+            nrealxperarray(i) = "0" : nlossyperarray(i) = "0"
+        Next
         maxnum = Int(ttnumly.Text)
         ReDim matsyscode(lmatsys.Items.Count - 1)
         For i As Integer = 0 To matsyscode.GetUpperBound(0)

@@ -55,4 +55,20 @@ Public Class MainWindowTests
         Environment.CurrentDirectory = started
     End Sub
 
+    <Fact>
+    Public Sub WithNoInputFileTheButtonsAskForOne()
+        Ui.Install()
+        Ui.Run(Sub()
+                   Dim w = Ui.Main()
+                   w.RfrOpt.PerformClick()
+                   w.eval.PerformClick()
+                   Assert.Equal(Cursors.Default, w.Cursor)
+                   w.OVLP.PerformClick()
+                   w.GetNum.PerformClick()
+                   w.Close()
+               End Sub)
+        Assert.Equal({"Please refresh input file list and select an input file", "Please select the .ovin file for overlap integral!",
+                      "Please refresh input file list and select an input file"}, Ui.Messages)
+    End Sub
+
 End Class

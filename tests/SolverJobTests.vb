@@ -12,6 +12,17 @@ Public Class SolverJobTests
         File.WriteAllText(Parameters.InputFolderPath & name, text.Replace(find, replacement))
     End Sub
 
+    ''' <summary>Aborts a run that is still going after 30 s, so a blocked solver fails the test.</summary>
+    Private Shared Sub AbortAStuckRun()
+        Ui.WhenOpen("Progress", Sub(f)
+                                    Dim t As New Timer With {.Interval = 30000, .Enabled = True}
+                                    AddHandler t.Tick, Sub()
+                                                           t.Dispose()
+                                                           If f.Visible Then CType(f, Progress).abort.PerformClick()
+                                                       End Sub
+                                End Sub)
+    End Sub
+
     <Fact>
     Public Sub LayerAndIndexProfileListTheirOutputsAndLogTheRun()
         Ui.Install("slab.wgi")
@@ -81,6 +92,39 @@ Public Class SolverJobTests
                    w.Close()
                End Sub)
         Assert.Equal({"Warnings: some data points do not converge.", "Please set GAMMAO = 1 for screening nonconverged data"}, Ui.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub ASolverThatPrintsMuchAndWritesAnEmptyDbRunsOnceAndIsReported()
+        Ui.Install("slab.wgi")
+        ' In the solver's place: counts its runs, prints far more than a pipe holds, then leaves an
+        ' empty .db at the output prefix of wguide.cfg (line 6).
+        File.WriteAllText(Parameters.m98engine, "#!/bin/sh" & vbLf & "cd ""$(dirname ""$0"")""; echo run >> runs; : > wguide.err; seq 100000; : > ""$(sed -n 6p wguide.cfg).db""" & vbLf)
+        AbortAStuckRun()
+        Ui.Run(Sub()
+                   Dim w = Ui.Main()
+                   w.eval.PerformClick()
+                   Assert.Equal({"slab.db"}, Names(w.OptBox))
+                   w.Close()
+               End Sub)
+        Assert.Equal({"run"}, File.ReadAllLines(Path.Combine(Ui.Root, "tools", "runs")))
+        Assert.Equal({"No output data has been generated. Check input file."}, Ui.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub AMissingSolverIsReportedAndTheRunEnds()
+        Ui.Install("slab.wgi")
+        AbortAStuckRun()
+        Ui.Run(Sub()
+                   Dim w = Ui.Main()
+                   w.layer.PerformClick()
+                   Parameters.m98engine = Path.Combine(Ui.Root, "tools", "missing.exe")
+                   w.layer.PerformClick()
+                   Assert.False(Application.OpenForms.OfType(Of Progress).Any(Function(f) f.Visible))
+                   Assert.Equal(Cursors.Default, w.Cursor)
+                   w.Close()
+               End Sub)
+        Assert.Single(Ui.Messages)
     End Sub
 
 End Class

@@ -31,6 +31,9 @@ Public Class WifeTests
                    ed.nextlayer.PerformClick()
                    ed.nreal.Text = "3.3"
                    ed.LAYGAM.Text = "2"
+                   Ui.WhenOpen("Save as", Sub(f) f.Close())
+                   ed.SaveFile.PerformClick()
+                   Assert.False(ed.IsDisposed)
                    SaveAs(ed, file)
                    Assert.True(ed.IsDisposed)
                End Sub)
@@ -85,6 +88,45 @@ Public Class WifeTests
                End Sub)
         Assert.Equal({"LAYER NREAL=3.55 NLOSS=0 TL=1", "LAYER MATSYS=3 XPERC=0.3 YPERC=0.6 TL=1", "LAYER MATSYS=14 PL=1.3 TL=1"},
                      IO.File.ReadAllLines(file).Where(Function(l) l.StartsWith("LAYER")))
+    End Sub
+
+    <Fact>
+    Public Sub SteppingKeepsEachLayersTypeAndCompositionReferences()
+        Ui.Install()
+        Dim file = Parameters.InputFolderPath & "ref.wgi"
+        Ui.Run(Sub()
+                   Dim ed = OpenEditor()
+                   ed.ResetLAYER.PerformClick()
+                   ed.UseMATS.Checked = True
+                   ed.lmatsys.SelectedIndex = 2
+                   ed.nreal.Text = "xperc2"
+                   ed.nloss.Text = "YPERC1"
+                   ed.nextlayer.PerformClick()
+                   Assert.True(ed.UseID.Checked)
+                   ed.prevlayer.PerformClick()
+                   Assert.True(ed.UseMATS.Checked)
+                   Assert.Equal("xperc2", ed.nreal.Text)
+                   SaveAs(ed, file)
+               End Sub)
+        Assert.Equal({"LAYER MATSYS=3 XPERC=^2 YPERC=^1 TL=1", "LAYER NREAL=3.6 NLOSS=0 TL=1", "LAYER NREAL=3.4 NLOSS=0 TL=1"},
+                     IO.File.ReadAllLines(file).Where(Function(l) l.StartsWith("LAYER")))
+    End Sub
+
+    <Fact>
+    Public Sub TheLayerCountStaysWithin40AndMayBeCleared()
+        Ui.Install()
+        Ui.Run(Sub()
+                   Dim ed = OpenEditor()
+                   ed.ttnumly.Text = "50" : Ui.Leave(ed.ttnumly)
+                   Assert.Equal("40", ed.ttnumly.Text)
+                   For i = 1 To 45
+                       ed.nextlayer.PerformClick()
+                   Next
+                   Assert.Equal("40", ed.layerno.Text)
+                   ed.ttnumly.Text = "" : Ui.Leave(ed.ttnumly)
+                   ed.Cancel.PerformClick()
+               End Sub)
+        Assert.Equal({"The total No. of layers cannot be greater than 40 in WIFE. Please use the text editor to add more layers!"}, Ui.Messages)
     End Sub
 
 End Class

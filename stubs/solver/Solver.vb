@@ -126,7 +126,7 @@ Module Program
         Return p.Replace("\"c, "/"c)
     End Function
 
-    ' Two runs may write the same files at once: write a unique temporary file, then rename it into place.
+    ' Each output appears whole: write a unique temporary file, then rename it into place.
     Sub WriteAtomic(target As String, text As String)
         Dim dir = Path.GetDirectoryName(target)
         If dir <> "" Then Directory.CreateDirectory(dir)
