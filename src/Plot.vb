@@ -13,14 +13,14 @@ Public Class Plot
     ''' </summary>
     Dim plotgraphs As System.Drawing.Bitmap
 
-#Region "GetBlockParaters"
+#Region "GetBlockParameters"
 
     Function GetBegin(ByVal blknum() As Integer, ByVal flnm As String) As Integer()
 
         Dim strarr1 As String, tmp As Integer
-        Dim strarr(), btmp() As String
+        Dim strarr() As String
         Dim btmp1() As Integer
-        Dim rowcnt, c, i, j As Integer
+        Dim rowcnt, c, j As Integer
 
         ' Every line must hold a non-space character before its first tab, or the (0) index below
         ' throws.
@@ -53,9 +53,9 @@ Public Class Plot
     Function GetEnd(ByVal blknum() As Integer, ByVal flnm As String) As Integer()
 
         Dim strarr1 As String, tmp As Integer
-        Dim strarr(), btmp() As String
+        Dim strarr() As String
         Dim btmp2() As Integer
-        Dim rowcnt, i, j, c As Integer
+        Dim rowcnt, j, c As Integer
 
         strarr = File.ReadAllLines(OutputFolderPath & flnm)
 
@@ -87,13 +87,11 @@ Public Class Plot
 #Region "Generate plot in a pane"
     Private Sub OverLayIP(ByVal zpane As GraphPane, ByVal i As Integer, ByVal filenm As String)
 
-        Dim strarrr, strarr1 As String
         Dim strarr() As String
         Dim list1 As New PointPairList
         Dim k As Integer
         Dim loc0 As Double
         Dim ipline As LineItem = Nothing
-        Dim oz As ColorSymbolRotator
 
         strarr = File.ReadAllLines(OutputFolderPath & filenm & ".ip")
         ' X values are shifted so the third line's position becomes 0. For example, if that line
@@ -106,7 +104,6 @@ Public Class Plot
             End If
         Next
 
-        oz = New ColorSymbolRotator
         ipline = zpane.AddCurve("Index Profile" & (i + 1).ToString, list1, Color.Gray, SymbolType.None)
         ipline.Line.Style = Drawing2D.DashStyle.DashDot
         ipline.Line.Width = 1
@@ -129,8 +126,8 @@ Public Class Plot
     ''' </summary>
     Private Sub GeneratePlot(ByVal bn() As Integer, ByVal xid As Integer, ByVal yids() As Integer, ByVal zgc As ZedGraphControl, ByVal plotf As String)
 
-        Dim strarr(), strarr1(), strarr2(), strarr3() As String
-        Dim tm0d3, filename As String
+        Dim strarr(), strarr1(), strarr2() As String
+        Dim filename As String
         Dim list As PointPairList
         Dim tmline As LineItem = Nothing
         Dim i, j As Integer
@@ -169,7 +166,7 @@ Public Class Plot
             ' Column titles come from the first line of the file.
             strarr1 = strarr(0).Split(vbTab)
 
-            Dim myPane As GraphPane = New GraphPane
+            Dim myPane As GraphPane
             If Not IPTYAxis Then
                 ' The rectangle only seeds the pane; SetLayout below recomputes every pane's
                 ' position and size.
@@ -226,7 +223,7 @@ Public Class Plot
     Private Sub OverLayPlots(ByVal bn() As Integer, ByVal xid As Integer, ByVal yids() As Integer, ByVal zgc As ZedGraphControl, ByVal plotf As String)
 
 
-        Dim strarr(), strarr1(), strarr2(), strarr3() As String, filename As String
+        Dim strarr(), strarr1(), strarr2() As String, filename As String
         Dim strarrr As String
         Dim myPane As GraphPane
         Dim z As ColorSymbolRotator
@@ -292,7 +289,7 @@ Public Class Plot
     ''' </summary>
     Private Sub OVL_files(ByVal bn() As Integer, ByVal xid As Integer, ByVal yids As Integer, ByVal zgc As ZedGraphControl, ByVal ovlfiles() As String)
 
-        Dim strarr(), strarr1(), strarr2(), strarr3() As String, filename As String
+        Dim strarr(), strarr1(), strarr2() As String
         Dim strarrr As String
         Dim myPane As GraphPane
         Dim list As PointPairList
@@ -300,7 +297,7 @@ Public Class Plot
         Dim tmline As LineItem = Nothing
         Dim z As ColorSymbolRotator
         Dim oz As ColorSymbolRotator
-        Dim strarriparr(), strarrip As String, filenameip As String
+        Dim strarriparr() As String, filenameip As String
         Dim listip As PointPairList
         Dim tmlineip As LineItem = Nothing
         Dim loc0 As Double
@@ -365,9 +362,8 @@ Public Class Plot
                     End If
                 Next
 
-                tmlineip = Nothing
                 ' IPlegends needs one entry per overlaid file.
-                tmlineip = myPane.AddCurve(IPlegends(i).ToString, listip, oz.NextColor, SymbolType.None)
+                tmlineip = myPane.AddCurve(IPlegends(i), listip, oz.NextColor, SymbolType.None)
                 tmlineip.Line.Style = Drawing2D.DashStyle.DashDot
                 tmlineip.Line.Width = 1
                 tmlineip.IsY2Axis = True
