@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Math
-Imports System.Diagnostics
 
 ''' <summary>
 ''' Progress window shown while the external solver runs. It closes itself when the solver exits or

@@ -1,8 +1,4 @@
-Imports System
 Imports System.IO
-Imports System.Collections.Generic
-Imports System.Data
-Imports System.Data.SqlClient
 
 
 ''' <summary>
@@ -16,7 +12,7 @@ Public Class SummaryOfDB
     Private Sub EigenValues_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
-        Dim GAMblah As Boolean = MainUI.CheckGAMinDB
+        MainUI.CheckGAMinDB()
 
         If Not Parameters.GAMcheck Then
 
@@ -24,8 +20,7 @@ Public Class SummaryOfDB
 
         End If
 
-        Dim ds3 = getdatatable()
-        DataGridView1.DataSource = ds3
+        DataGridView1.DataSource = getdatatable()
 
     End Sub
 
@@ -92,9 +87,9 @@ Public Class SummaryOfDB
             Dim lines() As String = dblines(i).Split(vbTab)
             ' Any gamma field that does not parse throws. Rows whose gamma is exactly 0 are
             ' dropped.
-            Dim IsGammaZero As Double = Double.Parse(lines(gammal))
+            Dim gamma As Double = Double.Parse(lines(gammal))
 
-            If Not IsGammaZero.Equals(0.0) Then
+            If Not gamma.Equals(0.0) Then
 
                 mylist.Add(dblines(i))
 
@@ -158,7 +153,7 @@ Public Class SummaryOfDB
             column.ColumnName = dblinesdel(0)(i)
             dt.Columns.Add(column)
 
-            If column.ColumnName.Contains(("WZR")) Then
+            If column.ColumnName.Contains("WZR") Then
                 wzrcolumn = i
             End If
 
