@@ -13,12 +13,11 @@ Public Class MainUI
         For Each fi In aryFi
             Me.IptBox.Items.Add(fi.Name)
         Next
-        ' The string "true" converts to Boolean True. Selecting an item raises
-        ' SelectedIndexChanged, which refills OptBox through RefreshOutput. The list is sorted, so
-        ' index 0 is the alphabetically first input file.
-        If Me.IptBox.Items.Count > 0 Then Me.IptBox.SetSelected(0, "true")
+        ' Selecting an item raises SelectedIndexChanged, which refills OptBox through RefreshOutput.
+        ' The list is sorted, so index 0 is the alphabetically first input file.
+        If Me.IptBox.Items.Count > 0 Then Me.IptBox.SetSelected(0, True)
 
-        If Me.OptBox.Items.Count > 0 Then Me.OptBox.SetSelected(0, "true")
+        If Me.OptBox.Items.Count > 0 Then Me.OptBox.SetSelected(0, True)
     End Sub
     Private Sub RefreshInput()
         Me.IptBox.Items.Clear()
@@ -28,7 +27,7 @@ Public Class MainUI
         For Each fi In aryFi
             Me.IptBox.Items.Add(fi.Name)
         Next
-        If Me.IptBox.Items.Count > 0 Then Me.IptBox.SetSelected(0, "true")
+        If Me.IptBox.Items.Count > 0 Then Me.IptBox.SetSelected(0, True)
 
     End Sub
 
@@ -46,7 +45,7 @@ Public Class MainUI
         For Each fi In aryFi
             Me.OptBox.Items.Add(fi.Name)
         Next
-        If Me.OptBox.Items.Count > 0 Then Me.OptBox.SetSelected(0, "true")
+        If Me.OptBox.Items.Count > 0 Then Me.OptBox.SetSelected(0, True)
     End Sub
 
 
@@ -169,7 +168,7 @@ Public Class MainUI
         If GAMrow.Equals(-1) Then
             MsgBox("Please set GAMMAO = 1 for screening nonconverged data")
             Parameters.GAMcheck = False
-            Exit Function
+            Return False
         Else
             Parameters.GAMcheck = True
             ' Starts at 1 to skip the header row. Double.Parse uses the current culture, and a
@@ -254,7 +253,7 @@ Public Class MainUI
     ''' </summary>
     Private Sub IptBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles IptBox.SelectedIndexChanged
         RefreshOutput()
-        If Me.OptBox.Items.Count > 0 Then Me.OptBox.SetSelected(0, "true")
+        If Me.OptBox.Items.Count > 0 Then Me.OptBox.SetSelected(0, True)
     End Sub
     Private Sub OptBox_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles OptBox.MouseUp
         ' The context menu opens only when an output file is selected, because its handlers all
@@ -275,7 +274,7 @@ Public Class MainUI
         ext = IO.Path.GetExtension(outfilepath)
         ' These extensions are handed to the program associated with them. Any other output is
         ' read, and plotted only if it has more than one line, since the first line is not data.
-        If ext.Equals(".ly") Or ext.Equals(".ovp") Or ext.Equals(".db") Or ext.Equals(".ip") Or ext.Equals(".ot") Or ext.Equals(".ovp") Then
+        If ext.Equals(".ly") Or ext.Equals(".ovp") Or ext.Equals(".db") Or ext.Equals(".ip") Or ext.Equals(".ot") Then
             Process.Start(outfilepath)
         Else
             Dim lines As String() = IO.File.ReadAllLines(outfilepath)
@@ -392,7 +391,7 @@ Public Class MainUI
         End If
     End Sub
 
-    Private Sub GetEigenvaluesModeLabelsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BriefSummaryOfDBFileToolStripMenuItem.Click
+    Private Sub BriefSummaryOfDBFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BriefSummaryOfDBFileToolStripMenuItem.Click
         If Me.IptBox.SelectedItem Is Nothing Then MsgBox("Please refresh input file list and select an input file") : Exit Sub
         Parameters.filefname = Me.IptBox.SelectedItem.ToString
         Parameters.filename = IO.Path.GetFileNameWithoutExtension(Parameters.InputFolderPath & Parameters.filefname)

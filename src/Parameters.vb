@@ -30,7 +30,7 @@ Module Parameters
     Public ref_file As String = Nothing                      'reference file
     Public OverlapCheck As Boolean = False                   'overlap calculation
     Public OLfiles As Boolean = False                        'overlay files
-    Public IPgenerated As Boolean = False                    'generate .wgip file
+    Public IPgenerated As Boolean = False                    'an .ip file was generated
 
     '----------------------------Iteration for overlay fields----------------------------
     Public plotfile As String
