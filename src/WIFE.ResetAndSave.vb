@@ -108,12 +108,8 @@ Partial Public Class WIFE
     Private Sub SaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFile.Click
         ' Int floors the converted text, so "2.7" gives layer 2.
         lynum = Int(layerno.Text)
-        ' Commits the layer currently on screen into the arrays before the file is written. An
-        ' XPERC or YPERC reference is kept as typed. Else Val reads only the leading number with a
-        ' period as the decimal point, so "3.5x" gives 3.5 and text with no leading number gives 0.
-        If UCase(Mid(Trim(nreal.Text), 1, 5)) = "XPERC" Then nrealxperarray(lynum) = nreal.Text Else nrealxperarray(lynum) = Val(nreal.Text)
-        If UCase(Mid(Trim(nloss.Text), 1, 5)) = "YPERC" Then nlossyperarray(lynum) = nloss.Text Else nlossyperarray(lynum) = Val(nloss.Text)
-        matsysarray(lynum) = lmatsys.SelectedIndex
+        ' Commits the layer currently on screen into the arrays before the file is written.
+        Call store_lyinfo()
         ' finish up dialog box stuff
         SaveFileDialog1.Title = "Save as"
         ' The text before the bar is the label shown in the dialog, and the text after it is the

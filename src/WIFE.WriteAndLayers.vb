@@ -223,6 +223,17 @@ Partial Public Class WIFE
 
     End Sub
 
+    ''' <summary>
+    ''' Stores the shown index, loss and material into the entry at lynum. A value starting with
+    ''' XPERC or YPERC is kept as typed. Else Val reads only the leading number with a period as
+    ''' the decimal point, so "3.5x" gives 3.5 and text with no leading number gives 0.
+    ''' </summary>
+    Private Sub store_lyinfo()
+        If UCase(Mid(Trim(nreal.Text), 1, 5)) = "XPERC" Then nrealxperarray(lynum) = nreal.Text Else nrealxperarray(lynum) = Val(nreal.Text)
+        If UCase(Mid(Trim(nloss.Text), 1, 5)) = "YPERC" Then nlossyperarray(lynum) = nloss.Text Else nlossyperarray(lynum) = Val(nloss.Text)
+        matsysarray(lynum) = lmatsys.SelectedIndex
+    End Sub
+
     Private Sub retrieve_lyinfo(ByVal type As Integer, ByVal mat As Integer, ByVal num As Integer)
         If type = 2 Then
             UseMATS.Checked = True
@@ -250,9 +261,7 @@ Partial Public Class WIFE
     Private Sub nextlayer_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nextlayer.Click
         lynum = Int(layerno.Text)
 
-        If UCase(Mid(Trim(nreal.Text), 1, 5)) = "XPERC" Then nrealxperarray(lynum) = nreal.Text Else nrealxperarray(lynum) = Val(nreal.Text)
-        If UCase(Mid(Trim(nloss.Text), 1, 5)) = "YPERC" Then nlossyperarray(lynum) = nloss.Text Else nlossyperarray(lynum) = Val(nloss.Text)
-        matsysarray(lynum) = lmatsys.SelectedIndex
+        Call store_lyinfo()
 
         update_typesel(lynum)
 
@@ -274,9 +283,7 @@ Partial Public Class WIFE
         update_typesel(lynum)
         ' Unlike the forward button, this also stores the thickness field before moving.
         tlarray(lynum) = Val(tl.Text)
-        If UCase(Mid(Trim(nreal.Text), 1, 5)) = "XPERC" Then nrealxperarray(lynum) = nreal.Text Else nrealxperarray(lynum) = Val(nreal.Text)
-        If UCase(Mid(Trim(nloss.Text), 1, 5)) = "YPERC" Then nlossyperarray(lynum) = nloss.Text Else nlossyperarray(lynum) = Val(nloss.Text)
-        matsysarray(lynum) = lmatsys.SelectedIndex
+        Call store_lyinfo()
 
         ' Layer 1 is the lower bound, so the number stays put there.
         If lynum = 1 Then
