@@ -236,11 +236,6 @@ Public Class MainUI
     Private Sub RfrIpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RfrIpt.Click
         RefreshInput()
     End Sub
-
-    Private Sub IptBox_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles IptBox.MouseDoubleClick
-        If Me.IptBox.SelectedItem Is Nothing Then MsgBox("Please refresh input file list and select an input file") : Exit Sub
-        Process.Start(Parameters.InputFolderPath & Me.IptBox.SelectedItem.ToString)
-    End Sub
     Private Sub IptBox_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles IptBox.MouseUp
         If (e.Button = Windows.Forms.MouseButtons.Right) Then
             Me.ContextMenuStrip1.Show(IptBox, e.Location)
@@ -286,7 +281,7 @@ Public Class MainUI
             End If
         End If
     End Sub
-    Private Sub EditSELECTEDFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditSELECTEDFileToolStripMenuItem.Click
+    Private Sub EditSELECTEDFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditSELECTEDFileToolStripMenuItem.Click, IptBox.MouseDoubleClick, EditSelectedInputFileToolStripMenuItem.Click, ViewSelectedInputFileToolStripMenuItem.Click
         If Me.IptBox.SelectedItem Is Nothing Then MsgBox("Please refresh input file list and select an input file") : Exit Sub
         Process.Start(Parameters.InputFolderPath & Me.IptBox.SelectedItem.ToString)
     End Sub
@@ -309,16 +304,8 @@ Public Class MainUI
     Private Sub CreateNewInputFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateNewInputFileToolStripMenuItem.Click
         WIFE.Show()
     End Sub
-    Private Sub EditSelectedInputFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditSelectedInputFileToolStripMenuItem.Click
-        If Me.IptBox.SelectedItem Is Nothing Then MsgBox("Please refresh input file list and select an input file") : Exit Sub
-        Process.Start(Parameters.InputFolderPath & Me.IptBox.SelectedItem.ToString)
-    End Sub
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Application.Exit()
-    End Sub
-    Private Sub ViewSelectedInputFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewSelectedInputFileToolStripMenuItem.Click
-        If Me.IptBox.SelectedItem Is Nothing Then MsgBox("Please refresh input file list and select an input file") : Exit Sub
-        Process.Start(Parameters.InputFolderPath & Me.IptBox.SelectedItem.ToString)
     End Sub
     Private Sub ViewSelectedOutputFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewSelectedOutputFileToolStripMenuItem.Click
         If Me.OptBox.SelectedItem Is Nothing Then MsgBox("Please refresh output file list and select an output file") : Exit Sub
@@ -335,7 +322,7 @@ Public Class MainUI
         evaluate("PROFILE")
     End Sub
 
-    Private Sub CalculateOverlapIntegralToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculateOverlapIntegralToolStripMenuItem.Click
+    Private Sub CalculateOverlapIntegralToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculateOverlapIntegralToolStripMenuItem.Click, OVLP.Click, CalculateOverlapIntegralToolStripMenuItem1.Click
         ' Only a .ovin file is accepted as the reference file for the overlap run.
         If Me.OptBox.SelectedItem Is Nothing OrElse Not IO.Path.GetExtension(Parameters.OutputFolderPath & Me.OptBox.SelectedItem.ToString).Equals(".ovin") Then
             MsgBox("Please select the .ovin file for overlap integral!")
@@ -375,23 +362,7 @@ Public Class MainUI
     End Sub
 
 
-    Private Sub GetNum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetNum.Click
-        If Me.IptBox.SelectedItem Is Nothing Then MsgBox("Please refresh input file list and select an input file") : Exit Sub
-        Parameters.filefname = Me.IptBox.SelectedItem.ToString
-        Parameters.filename = IO.Path.GetFileNameWithoutExtension(Parameters.InputFolderPath & Parameters.filefname)
-        GetEigens()
-    End Sub
-
-    Private Sub OVLP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OVLP.Click
-        If Me.OptBox.SelectedItem Is Nothing OrElse Not IO.Path.GetExtension(Parameters.OutputFolderPath & Me.OptBox.SelectedItem.ToString).Equals(".ovin") Then
-            MsgBox("Please select the .ovin file for overlap integral!")
-        Else
-            Parameters.ref_file = Me.OptBox.SelectedItem.ToString
-            OVLP_integral()
-        End If
-    End Sub
-
-    Private Sub BriefSummaryOfDBFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BriefSummaryOfDBFileToolStripMenuItem.Click
+    Private Sub GetNum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetNum.Click, BriefSummaryOfDBFileToolStripMenuItem.Click
         If Me.IptBox.SelectedItem Is Nothing Then MsgBox("Please refresh input file list and select an input file") : Exit Sub
         Parameters.filefname = Me.IptBox.SelectedItem.ToString
         Parameters.filename = IO.Path.GetFileNameWithoutExtension(Parameters.InputFolderPath & Parameters.filefname)
@@ -423,15 +394,6 @@ Public Class MainUI
         ' afterwards.
         My.Computer.FileSystem.DeleteFile(Parameters.InputFolderPath & Me.IptBox.SelectedItem.ToString)
         RefreshInput()
-    End Sub
-
-    Private Sub CalculateOverlapIntegralToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculateOverlapIntegralToolStripMenuItem1.Click
-        If Not IO.Path.GetExtension(Parameters.OutputFolderPath & Me.OptBox.SelectedItem.ToString).Equals(".ovin") Then
-            MsgBox("Please select the .ovin file for overlap integral!")
-        Else
-            Parameters.ref_file = Me.OptBox.SelectedItem.ToString
-            OVLP_integral()
-        End If
     End Sub
 
     Private Sub DeleteSelectedOutputFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteSelectedOutputFileToolStripMenuItem.Click
